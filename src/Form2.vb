@@ -40,6 +40,7 @@ Public Class Form2
         Button11.Hide()
         RichTextBox2.Hide()
         Button12.Hide()
+        Button14.Hide()
         WebBrowser3.Hide()
         Label6.Hide()
         Label7.Hide()
