@@ -249,6 +249,7 @@ Public Class Form2
         ' The text starts 100 units in from the top left of the page, in 21-point Arial rather
         ' than the note's own font.
         e.Graphics.DrawString(RichTextBox1.Text, drawFond, Brushes.Black, 100, 100)
+        drawFond.Dispose()
     End Sub
 
     Private Sub WebBrowser3_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser3.DocumentCompleted
