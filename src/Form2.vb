@@ -245,11 +245,11 @@ Public Class Form2
     ''' is never set, so output is always one page and text past the page bottom is cut off.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim drawFond As New Font("arial", 21, FontStyle.Regular)
+        Dim drawFont As New Font("arial", 21, FontStyle.Regular)
         ' The text starts 100 units in from the top left of the page, in 21-point Arial rather
         ' than the note's own font.
-        e.Graphics.DrawString(RichTextBox1.Text, drawFond, Brushes.Black, 100, 100)
-        drawFond.Dispose()
+        e.Graphics.DrawString(RichTextBox1.Text, drawFont, Brushes.Black, 100, 100)
+        drawFont.Dispose()
     End Sub
 
     Private Sub WebBrowser3_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser3.DocumentCompleted
